@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Dialog_ItemSelect
     Inherits System.Windows.Forms.Form
+
+    'Form 覆寫 Dispose 以清除元件清單。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    '為 Windows Form 設計工具的必要項
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: 以下為 Windows Form 設計工具所需的程序
     '可以使用 Windows Form 設計工具進行修改。
@@ -1043,4 +1059,39 @@ Partial Class Dialog_ItemSelect
 
     End Sub
 
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_ItemName As System.Windows.Forms.Label
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+    Friend WithEvents Label_ItemID As System.Windows.Forms.Label
+    Friend WithEvents TabControl_Item As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView_04Vehicle As System.Windows.Forms.ListView
+    Friend WithEvents ImageList_04Vehicle As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView_06Food As System.Windows.Forms.ListView
+    Friend WithEvents ImageList_06Food As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView_07Tool As System.Windows.Forms.ListView
+    Friend WithEvents ImageList_07Tool As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView_08Fighting As System.Windows.Forms.ListView
+    Friend WithEvents ImageList_08Fighting As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView_10Material As System.Windows.Forms.ListView
+    Friend WithEvents ImageList_10Material As System.Windows.Forms.ImageList
+    Friend WithEvents ImageList_Menu As System.Windows.Forms.ImageList
+    Friend WithEvents GroupBox_ID As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton_NumberID As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_EnglishID As System.Windows.Forms.RadioButton
+    Friend WithEvents Group_Durability As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown_Durability As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_MaxDurability As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_Durability As System.Windows.Forms.TrackBar
+    Friend WithEvents ImageList_01Blocks As System.Windows.Forms.ImageList
 End Class

@@ -7,6 +7,13 @@ Partial Public Class Dialog_ItemSelect
     Dim ItemID_Num, Item_subID As String
     Dim select_a As Integer
     Friend WithEvents ListView_01Blocks As ListView
+    ''' <summary>
+    ''' 按下確定後交給呼叫端的主ID與副ID；取消或關閉視窗時維持空字串。
+    ''' </summary>
+    Public ItemSelect_Result_MainID, ItemSelect_Result_SubID As String
+
+    Private Sub VarToText()
+    End Sub
 
     ''' <summary>
     ''' Maps the selected row to a numeric item ID and sub-type ID, then refreshes the command text.

@@ -1,0 +1,27 @@
+Public Class StartTests
+    <Fact>
+    Public Sub OpeningScreen_leads_to_the_main_menu_and_each_entry_opens_its_window()
+        Ui.Run(Sub()
+                   Program.Forms.OpeningScreen.Show()
+                   Assert.True(WaitFor(Function() Program.Forms.Form_Main.Visible AndAlso Not Program.Forms.OpeningScreen.Visible))
+                   Dim main = Program.Forms.Form_Main
+                   Dim entries As New Dictionary(Of Object, Func(Of Form)) From {
+                       {main.Button_CommonCommand, Function() Program.Forms.Form_CommonCommand},
+                       {main.Button_CustomItem, Function() Program.Forms.Form_CustomItem},
+                       {main.Button_Potion_Item, Function() Program.Forms.Form_Potion_Item},
+                       {main.Button_CustomEntity, Function() Program.Forms.Form_CustomEntity},
+                       {main.Button_Villager, Function() Program.Forms.Form_Villager},
+                       {main.Button_NoteBlock, Function() Program.Forms.Form_NoteBlock},
+                       {main.Button_CustomSkull, Function() Program.Forms.Form_CustomSkull},
+                       {main.Button_TechnicalBlock, Function() Program.Forms.Form_TechnicalBlock},
+                       {main.Button_CommandStorage, Function() Program.Forms.Form_CommandStorage},
+                       {main.更新內容ToolStripMenuItem, Function() Program.Forms.Form_UpdateDetail}}
+                   For Each entry In entries
+                       entry.Key.PerformClick()
+                       Dim window = entry.Value.Invoke()
+                       Assert.True(window.Visible, window.Name)
+                       window.Close()
+                   Next
+               End Sub)
+    End Sub
+End Class
