@@ -279,7 +279,6 @@ Partial Class Form_CustomSkull
         '
         'PictureBox_Preview
         '
-        Me.PictureBox_Preview.ImageLocation = "https://mc-heads.net/head/GarveDor"
         Me.PictureBox_Preview.Location = New System.Drawing.Point(6, 21)
         Me.PictureBox_Preview.Name = "PictureBox_Preview"
         Me.PictureBox_Preview.Size = New System.Drawing.Size(180, 191)

@@ -7,6 +7,7 @@ Public Class Form_CustomSkull
     ''' This must match the initial BottomMessage text, since MouseLeave handlers restore it.
     ''' </summary>
     Dim Mainmessage As String = "按 Ctrl+E 可以呼叫主選單。"
+    Dim preview_loading As Boolean
 
     Private Sub Form_CustomSkull_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -63,10 +64,31 @@ Public Class Form_CustomSkull
     End Sub
 
     Private Sub TextBox_ID_TextChanged(sender As Object, e As EventArgs) Handles TextBox_ID.TextChanged
-        ' Every keystroke starts a new preview load. Resetting BackColor clears the red mark set
-        ' by Button_Output_Click.
-        PictureBox_Preview.ImageLocation = "http://mc-heads.net/head/" & TextBox_ID.Text & ".png"
+        ' A keystroke starts a preview load unless one is still running; then LoadCompleted loads
+        ' the ID typed last (Mono's PictureBox refuses a second load while one runs). Resetting
+        ' BackColor clears the red mark set by Button_Output_Click.
+        If Not preview_loading Then Load_Preview()
         TextBox_ID.BackColor = Color.White
+    End Sub
+
+    Private Sub Load_Preview()
+        preview_loading = True
+        PictureBox_Preview.ImageLocation = My.Settings.SkullPreviewUrl & TextBox_ID.Text & ".png"
+    End Sub
+
+    Private Sub PictureBox_Preview_LoadCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles PictureBox_Preview.LoadCompleted
+        preview_loading = False
+        If PictureBox_Preview.ImageLocation <> My.Settings.SkullPreviewUrl & TextBox_ID.Text & ".png" Then Load_Preview()
+    End Sub
+
+    Private Sub LinkLabel_mchead_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel_mchead.LinkClicked
+        ' Tag holds the site's address. Mono does not hand an address to the browser itself, so
+        ' on Linux it goes to xdg-open.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", LinkLabel_mchead.Tag)
+        Else
+            Process.Start(LinkLabel_mchead.Tag)
+        End If
     End Sub
 
     Private Sub ListView_Skull_MouseEnter(sender As Object, e As EventArgs) Handles ListView_Skull.MouseEnter

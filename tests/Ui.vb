@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -33,6 +34,31 @@ Public Module Ui
                     End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
+
+    ''' <summary>
+    ''' Runs body and answers every message box it shows (MsgBox is modal) with the given button;
+    ''' returns the texts of those boxes.
+    ''' </summary>
+    Public Function MsgBoxes(body As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form).ToList()
+                                       If box.GetType().Name = "MessageBoxForm" AndAlso answered.Add(box) Then
+                                           texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                           box.DialogResult = answer
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            body()
+        Finally
+            timer.Stop()
+        End Try
+        Return texts
+    End Function
 
     ''' <summary>Lets the message loop run until the condition holds or the time is up.</summary>
     Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Double = 10) As Boolean

@@ -42,6 +42,56 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>檢查更新時用來確認連線的主機</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("www.google.com")> _
+        Public ReadOnly Property PingHost() As String
+            Get
+                Return CType(Me("PingHost"), String)
+            End Get
+        End Property
+
+        '''<summary>更新伺服器 (mccg-version.txt 與 mccg-download.txt 所在處)</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/")> _
+        Public ReadOnly Property UpdateServerUrl() As String
+            Get
+                Return CType(Me("UpdateServerUrl"), String)
+            End Get
+        End Property
+
+        '''<summary>更新伺服器的鏡像，主伺服器下載失敗時使用</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://mirror.example/")> _
+        Public ReadOnly Property UpdateMirrorUrl() As String
+            Get
+                Return CType(Me("UpdateMirrorUrl"), String)
+            End Get
+        End Property
+
+        '''<summary>更新內容頁面</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://drive.example/file/d/update-notes/view")> _
+        Public ReadOnly Property UpdateDetailUrl() As String
+            Get
+                Return CType(Me("UpdateDetailUrl"), String)
+            End Get
+        End Property
+
+        '''<summary>頭顱預覽圖的網址，後面接玩家ID與 .png</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://mc-heads.net/head/")> _
+        Public ReadOnly Property SkullPreviewUrl() As String
+            Get
+                Return CType(Me("SkullPreviewUrl"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
