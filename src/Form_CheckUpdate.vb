@@ -71,7 +71,7 @@ Public Class Form_CheckUpdate
     End Sub
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         If progress <= 0 Then
-            If My.Computer.Network.Ping("www.google.com") = True Then
+            If My.Computer.Network.Ping(My.Settings.PingHost) = True Then
             Else
                 ' Error codes are recorded only on a check the user asked for; automatic checks
                 ' fail silently.
@@ -83,7 +83,7 @@ Public Class Form_CheckUpdate
         ElseIf progress <= 1 Then
             '下載版本檢閱檔
             Try
-                url = "https://updates.example/mccg-version.txt"
+                url = My.Settings.UpdateServerUrl & "mccg-version.txt"
                 client.DownloadFile(url, Application.UserAppDataPath & "\version.tmp")
                 Do While client.IsBusy
                     Application.DoEvents()
@@ -92,7 +92,7 @@ Public Class Form_CheckUpdate
                 ' The mirror is tried only when the primary download throws; only a mirror failure
                 ' ends the check.
                 Try
-                    url = "https://mirror.example/mccg-version.txt"
+                    url = My.Settings.UpdateMirrorUrl & "mccg-version.txt"
                     client.DownloadFile(url, Application.UserAppDataPath & "\version.tmp")
                     Do While client.IsBusy
                         Application.DoEvents()
@@ -155,14 +155,14 @@ Public Class Form_CheckUpdate
         ElseIf progress <= 4 Then
             '下載最新版連結
             Try
-                url = "https://updates.example/mccg-download.txt"
+                url = My.Settings.UpdateServerUrl & "mccg-download.txt"
                 client.DownloadFile(url, Application.UserAppDataPath & "\download.tmp")
                 Do While client.IsBusy
                     Application.DoEvents()
                 Loop
             Catch ex As Exception
                 Try
-                    url = "https://mirror.example/mccg-download.txt"
+                    url = My.Settings.UpdateMirrorUrl & "mccg-download.txt"
                     client.DownloadFile(url, Application.UserAppDataPath & "\download.tmp")
                     Do While client.IsBusy
                         Application.DoEvents()

@@ -16,6 +16,11 @@ Public Class Form_Main
         End Get
         Set(value As Boolean)
             launch_update_check_value = value
+            If value Then
+                ' 自動檢查不顯示錯誤訊息。
+                Form_CheckUpdate.user_check_update = False
+                Form_CheckUpdate.Show()
+            End If
         End Set
     End Property
 
@@ -70,12 +75,42 @@ Public Class Form_Main
     End Sub
 
     Private Sub CheckUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckUpdateToolStripMenuItem.Click
+        update_error = 0
+        Form_CheckUpdate.user_check_update = True
+        Form_CheckUpdate.ShowDialog()
+        ' 關閉的對話方塊不會被釋放，釋放後下一次檢查才會重新從第一步開始。
+        Form_CheckUpdate.Dispose()
+        Select Case update_error
+            Case 1
+                xxx = MsgBox("無法連線到網路，請確認網路連線後再試一次。", vbCritical, "錯誤")
+            Case 2
+                xxx = MsgBox("無法下載版本檢閱檔，請稍後再試一次。", vbCritical, "錯誤")
+            Case 3
+                xxx = MsgBox("無法讀取版本檢閱檔，請稍後再試一次。", vbCritical, "錯誤")
+            Case 4
+                xxx = MsgBox("無法下載新版本的連結，請稍後再試一次。", vbCritical, "錯誤")
+            Case 5
+                xxx = MsgBox("無法讀取新版本的連結，請稍後再試一次。", vbCritical, "錯誤")
+        End Select
     End Sub
 
     Private Sub DownloadUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DownloadUpdateToolStripMenuItem.Click
+        If update_url = "" Then
+            xxx = MsgBox("還沒有取得新版本的下載連結，請先檢查更新。", vbExclamation, "錯誤")
+        ElseIf Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono 不會把網址交給瀏覽器，所以在 Linux 上交給 xdg-open。
+            Process.Start("xdg-open", update_url)
+        Else
+            Process.Start(update_url)
+        End If
     End Sub
 
+    ''' <summary>
+    ''' Form_CheckUpdate 找到新版本時啟動，通知使用者一次。
+    ''' </summary>
     Private Sub Timer_Update_Tick(sender As Object, e As EventArgs) Handles Timer_Update.Tick
+        Timer_Update.Enabled = False
+        xxx = MsgBox("有新版本可以下載！" & vbCrLf & "請點選「目錄」→「" & Replace(DownloadUpdateToolStripMenuItem.Text, " (&D)", "") & "」取得。", vbInformation, "系統訊息")
     End Sub
 
     Private Sub 結束整個程式ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 結束整個程式ToolStripMenuItem.Click

@@ -44,7 +44,7 @@ Partial Class Form_UpdateDetail
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(500, 361)
         Me.WebBrowser1.TabIndex = 1
-        Me.WebBrowser1.Url = New System.Uri("https://drive.example/file/d/update-notes/view", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri(My.Settings.UpdateDetailUrl, System.UriKind.Absolute)
         '
         'MenuStrip1
         '

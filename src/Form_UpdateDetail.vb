@@ -10,8 +10,8 @@ Public Class Form_UpdateDetail
     End Sub
 
     Private Sub 回到更新頁ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 回到更新頁ToolStripMenuItem.Click
-        ' Same address as the designer's initial Url; change both together.
-        WebBrowser1.Navigate("https://drive.example/file/d/update-notes/view")
+        ' The designer's initial Url reads the same setting.
+        WebBrowser1.Navigate(My.Settings.UpdateDetailUrl)
         LoadingStatusLabel1.Text = "資訊讀取中......"
     End Sub
 

@@ -5,6 +5,8 @@ Public Class StartTests
                    Program.Forms.OpeningScreen.Show()
                    Assert.True(WaitFor(Function() Program.Forms.Form_Main.Visible AndAlso Not Program.Forms.OpeningScreen.Visible))
                    Dim main = Program.Forms.Form_Main
+                   ' The main menu's automatic update check runs once and closes by itself.
+                   Assert.True(WaitFor(Function() Not Application.OpenForms.OfType(Of Form_CheckUpdate).Any()))
                    Dim entries As New Dictionary(Of Object, Func(Of Form)) From {
                        {main.Button_CommonCommand, Function() Program.Forms.Form_CommonCommand},
                        {main.Button_CustomItem, Function() Program.Forms.Form_CustomItem},
