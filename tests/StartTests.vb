@@ -2,8 +2,11 @@ Public Class StartTests
     <Fact>
     Public Sub OpeningScreen_leads_to_the_main_menu_and_each_entry_opens_its_window()
         Ui.Run(Sub()
-                   Program.Forms.OpeningScreen.Show()
-                   Assert.True(WaitFor(Function() Program.Forms.Form_Main.Visible AndAlso Not Program.Forms.OpeningScreen.Visible))
+                   ' The splash is kept in a variable: asking for the default instance again after it
+                   ' closed would make a new splash, whose timer opens the main menu once more.
+                   Dim splash = Program.Forms.OpeningScreen
+                   splash.Show()
+                   Assert.True(WaitFor(Function() Program.Forms.Form_Main.Visible AndAlso splash.IsDisposed))
                    Dim main = Program.Forms.Form_Main
                    ' The main menu's automatic update check runs once and closes by itself.
                    Assert.True(WaitFor(Function() Not Application.OpenForms.OfType(Of Form_CheckUpdate).Any()))

@@ -23,6 +23,11 @@ Public Module Ui
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             ready.WaitOne()
+            ' The message loop ends before the test domain unloads, so nothing is left painting.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                 host.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                                 t.Join(5000)
+                                                             End Sub
         End If
         Dim failure As Exception = Nothing
         host.Invoke(Sub()
@@ -59,6 +64,26 @@ Public Module Ui
         End Try
         Return texts
     End Function
+
+    ''' <summary>
+    ''' Runs trigger, which shows the dialog modally, and drives the dialog with drive once it is
+    ''' on screen.
+    ''' </summary>
+    Public Sub Modal(dialog As Form, drive As Action, trigger As Action)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   If dialog.Visible Then
+                                       timer.Stop()
+                                       drive()
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            trigger()
+        Finally
+            timer.Stop()
+        End Try
+    End Sub
 
     ''' <summary>Lets the message loop run until the condition holds or the time is up.</summary>
     Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Double = 10) As Boolean
