@@ -39,6 +39,7 @@ Public Class Dialog_TargetSelect
 
     Private Sub Dialog_TargetSelect_Load(sender As Object, e As EventArgs) Handles Me.Load
         Advanced = False
+        Me.Button_advance.Text = "進階>>"
         ' The narrow width shows only the groups left of x=381; Button_advance switches between
         ' this width and 748. The height stays 601 in both.
         Me.Size = New Drawing.Size(393, 601)
@@ -588,7 +589,7 @@ Public Class Dialog_TargetSelect
         Me.NumericUpDown_Position_Radius.Enabled = Me.CheckBox_Position_Radius.Checked
     End Sub
 
-    Private Sub NumericUpDown_Position_Radius_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_Position_Radius.ValueChanged
+    Private Sub NumericUpDown_Position_Radius_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_Position_Radius.ValueChanged, NumericUpDown_Position_Radius_min.ValueChanged
         target_Preview()
     End Sub
 

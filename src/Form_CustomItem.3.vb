@@ -57,10 +57,10 @@ Partial Public Class Form_CustomItem
                 Output_NBTtags += ","
             End If
             Output_NBTtags += "Lore:[""" '例子："Lore:[" & Chr(34) & "1rd"",""2nd"",""3th" & Chr(34) & ",""0鹅鹅鹅""]" '"Lore:[""1rd"",""2nd"",""3th"",""0鹅鹅鹅""]"
-            ' Each CRLF-separated line of the text box becomes its own quoted string. For example
-            ' "a" CRLF "b" yields Lore:["a","b"]. An empty box yields Lore:[""], and a trailing
-            ' newline adds an empty last entry.
-            Output_NBTtags += Replace(TextBox_CustomInfo.Text, vbCrLf, """,""")
+            ' Each line of the text box (CRLF, or LF as typed under Mono) becomes its own quoted
+            ' string. For example "a" CRLF "b" yields Lore:["a","b"]. An empty box yields Lore:[""],
+            ' and a trailing newline adds an empty last entry.
+            Output_NBTtags += Replace(Replace(TextBox_CustomInfo.Text, vbCrLf, vbLf), vbLf, """,""")
             Output_NBTtags += """]"
             displayTags00 = 1
         End If

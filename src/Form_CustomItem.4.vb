@@ -119,8 +119,9 @@ Partial Public Class Form_CustomItem
 			xxx = MsgBox("道具ID欄不能為空白。", MsgBoxStyle.Critical, "錯誤")
 		Else
 			Get_NBTTag()
-			' An empty compound adds nothing to the command, so it is dropped and no tag is passed
-			' on.
+			' The trade takes the bare compound, so tag mode's ",tag:" prefix is dropped. An empty
+			' compound adds nothing to the command, so it is dropped and no tag is passed on.
+			If Radio_NBTTag.Checked Then Output_NBTtags = Mid(Output_NBTtags, Len(",tag:") + 1)
 			If Output_NBTtags = "{}" Then Output_NBTtags = ""
 			
 			Dialog_ItemGOTO.ItemCount = NumericUpDown_amount.Value

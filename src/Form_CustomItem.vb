@@ -75,7 +75,7 @@ Partial Public Class Form_CustomItem
     ''' 主訊息
     ''' </summary>
     ''' <remarks></remarks>
-    Dim Mainmessage As String
+    Dim Mainmessage As String = "按 Ctrl+E 可以呼叫主選單。"
     Dim attributeTemp As String
     Dim attributeTagCheck As Short
     ''' <summary>

@@ -123,9 +123,9 @@ Public Class Form_Potion_Item
                     potion_ID_18 = 8268
             End Select
             ' Adding 8192 to the 1.8 data value gives the splash form. For example, regeneration
-            ' 8193 becomes 16385.
-            If CheckBox_18splash.Checked = True Then potion_ID_18 = potion_ID_18 + 8192
+            ' 8193 becomes 16385. The stored value stays the plain one.
             ItemSubID = potion_ID_18
+            If CheckBox_18splash.Checked = True Then ItemSubID = potion_ID_18 + 8192
         End If
         tags = 0
         Output_NBTtags += "{"
@@ -178,9 +178,9 @@ Public Class Form_Potion_Item
                     Output_NBTtags += ","
                 End If
                 Output_NBTtags += "Lore:["""
-                ' Every line break in the lore starts a new string element. For example, "a" CRLF
-                ' "b" becomes Lore:["a","b"].
-                Output_NBTtags += Replace(TextBox_iteminfo.Text, vbCrLf, """,""")
+                ' Every line break in the lore (CRLF, or LF as typed under Mono) starts a new string
+                ' element. For example, "a" CRLF "b" becomes Lore:["a","b"].
+                Output_NBTtags += Replace(Replace(TextBox_iteminfo.Text, vbCrLf, vbLf), vbLf, """,""")
                 Output_NBTtags += """]"
                 tags_display = 1
             End If
