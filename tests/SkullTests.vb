@@ -44,7 +44,7 @@ Public Class SkullTests
     Public Sub A_preset_fills_the_ID_and_the_preview_follows_the_ID_typed_last()
         Ui.Run(Sub()
                    Dim f = Skull()
-                   f.ListView_Skull.Items(13).Selected = True
+                   Choose(f.ListView_Skull, 13)
                    Assert.Equal("Steve", f.TextBox_ID.Text)
                    f.TextBox_ID.Text = "A"
                    f.TextBox_ID.Text = "Ab"
@@ -59,7 +59,7 @@ Public Class SkullTests
         Dim log = Stubs.Browser()
         Ui.Run(Sub()
                    Dim f = Skull()
-                   f.GetType().GetMethod("LinkLabel_mchead_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.LinkLabel_mchead, Nothing})
+                   Raise(f, "LinkLabel_mchead_LinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel_mchead.Links(0)))
                End Sub)
         Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllText(log).Contains("https://mc-heads.net/")))
     End Sub

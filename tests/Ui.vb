@@ -42,16 +42,18 @@ Public Module Ui
 
     ''' <summary>
     ''' Runs body and answers every message box it shows (MsgBox is modal) with the given button;
-    ''' returns the texts of those boxes.
+    ''' returns the texts of those boxes. kind names another modal form type to answer instead,
+    ''' such as the colour dialog's form.
     ''' </summary>
-    Public Function MsgBoxes(body As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
+    Public Function MsgBoxes(body As Action, Optional answer As DialogResult = DialogResult.OK, Optional kind As String = "MessageBoxForm") As List(Of String)
         Dim texts As New List(Of String)
         Dim answered As New HashSet(Of Form)
         Dim timer As New Windows.Forms.Timer With {.Interval = 20}
         AddHandler timer.Tick, Sub()
                                    For Each box In Application.OpenForms.Cast(Of Form).ToList()
-                                       If box.GetType().Name = "MessageBoxForm" AndAlso answered.Add(box) Then
-                                           texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                       If box.GetType().Name = kind AndAlso answered.Add(box) Then
+                                           Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           texts.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
                                            box.DialogResult = answer
                                        End If
                                    Next
@@ -83,6 +85,30 @@ Public Module Ui
         Finally
             timer.Stop()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Calls a window's own handler for an event that a test cannot raise through the control
+    ''' (a key press, a track bar scroll, a link click).
+    ''' </summary>
+    Public Sub Raise(target As Object, handler As String, Optional e As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, {target, If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Brings the button's tab pages to the front, as a user would, and clicks it.</summary>
+    Public Sub Press(button As Button)
+        Dim c As Control = button
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Selects one row of a list view the way a click does: the others are deselected.</summary>
+    Public Sub Choose(list As ListView, row As Integer)
+        list.SelectedItems.Clear()
+        list.Items(row).Selected = True
     End Sub
 
     ''' <summary>Lets the message loop run until the condition holds or the time is up.</summary>
