@@ -82,13 +82,8 @@ Public Class Form_CustomSkull
     End Sub
 
     Private Sub LinkLabel_mchead_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel_mchead.LinkClicked
-        ' Tag holds the site's address. Mono does not hand an address to the browser itself, so
-        ' on Linux it goes to xdg-open.
-        If Environment.OSVersion.Platform = PlatformID.Unix Then
-            Process.Start("xdg-open", LinkLabel_mchead.Tag)
-        Else
-            Process.Start(LinkLabel_mchead.Tag)
-        End If
+        ' Tag holds the site's address.
+        Form_Main.Open_Browser(LinkLabel_mchead.Tag)
     End Sub
 
     Private Sub ListView_Skull_MouseEnter(sender As Object, e As EventArgs) Handles ListView_Skull.MouseEnter

@@ -97,11 +97,19 @@ Public Class Form_Main
     Private Sub DownloadUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DownloadUpdateToolStripMenuItem.Click
         If update_url = "" Then
             xxx = MsgBox("還沒有取得新版本的下載連結，請先檢查更新。", vbExclamation, "錯誤")
-        ElseIf Environment.OSVersion.Platform = PlatformID.Unix Then
-            ' Mono 不會把網址交給瀏覽器，所以在 Linux 上交給 xdg-open。
-            Process.Start("xdg-open", update_url)
         Else
-            Process.Start(update_url)
+            Open_Browser(update_url)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 用瀏覽器開啟網址。Mono 不會把網址交給瀏覽器，所以在 Linux 上交給 xdg-open。
+    ''' </summary>
+    Public Shared Sub Open_Browser(url As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", url)
+        Else
+            Process.Start(url)
         End If
     End Sub
 

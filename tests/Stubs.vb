@@ -2,14 +2,14 @@ Imports System.IO
 
 ''' <summary>Points the program at the stand-ins in stubs/.</summary>
 Public Module Stubs
-    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+    Private ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
 
     ''' <summary>
     ''' Starts the update server stand-in (Python's http.server) over a new folder holding the two
     ''' update files, and points the update settings (and the ping host) at it. Dispose stops it
     ''' and puts the settings back.
     ''' </summary>
-    Public Function UpdateServer(version As String, download As String) As IDisposable
+    Public Function UpdateServer(version As String, download As String) As StandIn
         Dim folder = Path.Combine(Path.GetTempPath(), "update-" & Guid.NewGuid().ToString())
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "mccg-version.txt"), "版本" & vbLf & version & vbLf)
@@ -35,23 +35,22 @@ Public Module Stubs
                 Threading.Thread.Sleep(100)
             End Try
         Loop
-        Return New Stopper(Sub()
-                               If Not server.HasExited Then server.Kill()
-                               server.WaitForExit()
-                               settings("PingHost") = "www.google.com"
-                               settings("UpdateServerUrl") = "https://updates.example/"
-                               settings("UpdateMirrorUrl") = "https://mirror.example/"
-                           End Sub)
+        Return New StandIn With {.Server = server}
     End Function
 
-    Private Class Stopper
+    Public Class StandIn
         Implements IDisposable
-        Private ReadOnly action As Action
-        Public Sub New(action As Action)
-            Me.action = action
+        Public Server As Process
+
+        ''' <summary>Stops the server; the settings keep pointing at its closed port.</summary>
+        Public Sub StopServer()
+            If Not Server.HasExited Then Server.Kill()
+            Server.WaitForExit()
         End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
-            action()
+            StopServer()
+            RW_MineCraft指令生成器.My.MySettings.Default.Reload()
         End Sub
     End Class
 

@@ -54,13 +54,8 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub A_server_that_is_down_is_reported_on_a_user_check_only()
-        Dim server = Stubs.UpdateServer("9.0.0", Link)
-        Dim down = RW_MineCraft指令生成器.My.MySettings.Default.UpdateServerUrl
-        server.Dispose()
-        Try
-            RW_MineCraft指令生成器.My.MySettings.Default("PingHost") = "127.0.0.1"
-            RW_MineCraft指令生成器.My.MySettings.Default("UpdateServerUrl") = down
-            RW_MineCraft指令生成器.My.MySettings.Default("UpdateMirrorUrl") = down
+        Using server = Stubs.UpdateServer("9.0.0", Link)
+            server.StopServer()
             Ui.Run(Sub()
                        Dim main = FreshMenu()
                        main.update_error = 0
@@ -71,11 +66,7 @@ Public Class UpdateTests
                        Assert.Equal(2, main.update_error)
                        Assert.Equal({"無法下載版本檢閱檔，請稍後再試一次。"}, messages)
                    End Sub)
-        Finally
-            RW_MineCraft指令生成器.My.MySettings.Default("PingHost") = "www.google.com"
-            RW_MineCraft指令生成器.My.MySettings.Default("UpdateServerUrl") = "https://updates.example/"
-            RW_MineCraft指令生成器.My.MySettings.Default("UpdateMirrorUrl") = "https://mirror.example/"
-        End Try
+        End Using
     End Sub
 
     <Fact>
