@@ -197,11 +197,14 @@ Public Class Form_CommonCommand
     ''' </summary>
     Dim Mainmessage As String = "按 Ctrl+E 可以呼叫主選單。"
     Private Sub Form_CommonCommand_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' Setting the index raises SelectedIndexChanged, so TextColorOutput already runs here,
-        ' before the next line assigns TextcolorTemp.
-        ListBox_TextColor.SelectedIndex = 0
-        ' Stored as "0", matching the designer's initial preview text "&0".
+        ' Stored as "0", matching the designer's initial preview text "&0". It is set first,
+        ' because setting the index raises SelectedIndexChanged, which rebuilds the preview.
         TextcolorTemp = 0
+        ListBox_TextColor.SelectedIndex = 0
+        ' Mono's TextBox has an edit menu of its own that wins over the ContextMenuStrip; on
+        ' Windows a TextBox has none, so this changes nothing there.
+        TextBox_TextColor.ContextMenu = Nothing
+        TextBox_CommandBlock.ContextMenu = Nothing
     End Sub
 
     ''' <summary>

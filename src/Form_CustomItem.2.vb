@@ -94,7 +94,9 @@ Partial Public Class Form_CustomItem
             ListBox_CanDestroy.Items.Clear()
             ListBox_CanPlaceOn.Items.Clear()
 
-            CheckBox_LeatherArmorColor.Checked = False
+            CheckBox_Enchant.Checked = False
+            CheckBox_EB.Checked = False
+            CheckBox_RepairCost.Checked = False
 
             ' NumericUpDown throws when a value lies outside its Minimum..Maximum range. Both 0
             ' here and 1 below must stay inside the control's range.

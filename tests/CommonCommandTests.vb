@@ -37,7 +37,10 @@ Public Class CommonCommandTests
     <Fact>
     Public Sub The_colour_code_preview_takes_its_prefix_from_the_list()
         Ui.Run(Sub()
+                   ' A window opened anew shows the designer's "&0".
+                   Program.Forms.Form_CommonCommand.Close()
                    Dim f = Window()
+                   Assert.Equal("&0", f.TextBox_TextColor.Text)
                    f.ListBox_TextColor.SelectedIndex = 0
                    f.C鮮紅ToolStripMenuItem.PerformClick()
                    Assert.Equal("&C", f.TextBox_TextColor.Text)

@@ -8,9 +8,6 @@ Public Class CustomItemTests
         MsgBoxes(Sub() f.Button_Reset.PerformClick(), DialogResult.Yes)
         f.Radio_give.Checked = True
         f.TextBox_Give.Text = "@p"
-        f.CheckBox_Enchant.Checked = False
-        f.CheckBox_EB.Checked = False
-        f.CheckBox_RepairCost.Checked = False
         f.NumericUpDown_amount.Value = 1
         Return f
     End Function
@@ -90,11 +87,17 @@ Public Class CustomItemTests
                    f.TextBox_Item_MainID.Text = "apple"
                    f.CheckBox_Unbreakable.Checked = True
                    f.ListBox_CanDestroy.Items.Add("stone")
+                   f.CheckBox_Enchant.Checked = True
+                   f.CheckBox_EB.Checked = True
+                   f.CheckBox_RepairCost.Checked = True
                    MsgBoxes(Sub() f.Button_Reset.PerformClick(), DialogResult.Yes)
                    Assert.Equal("", f.TextBox_Item_MainID.Text)
                    Assert.Equal("0", f.TextBox_Item_SubID.Text)
-                   Assert.False(f.CheckBox_Unbreakable.Checked)
                    Assert.Empty(f.ListBox_CanDestroy.Items)
+                   f.Radio_give.Checked = True
+                   f.TextBox_Item_MainID.Text = "leather_chestplate"
+                   f.Button_Generate.PerformClick()
+                   Assert.Equal("/give @p leather_chestplate 1 0 ", f.TextBox_Output.Text)
                End Sub)
     End Sub
 
