@@ -5,6 +5,15 @@
 ''' </summary>
 Public Class Dialog_TargetSelect
     Private Advanced As Boolean = False
+    ''' <summary>
+    ''' The form's own scaling (AutoScaleMode Font) since it was made. The fixed sizes that Load and
+    ''' Button_advance set are in the designer's scale and are multiplied by it.
+    ''' </summary>
+    Private ScaleFactor As New SizeF(1, 1)
+    Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+        MyBase.ScaleControl(factor, specified)
+        ScaleFactor = New SizeF(ScaleFactor.Width * factor.Width, ScaleFactor.Height * factor.Height)
+    End Sub
     Private warning_color As Boolean
     Private IsPlayer As Boolean
     ''' <summary>
@@ -41,8 +50,8 @@ Public Class Dialog_TargetSelect
         Advanced = False
         Me.Button_advance.Text = "進階>>"
         ' The narrow width shows only the groups left of x=381; Button_advance switches between
-        ' this width and 748. The height stays 601 in both.
-        Me.Size = New Drawing.Size(393, 601)
+        ' this width and 748. The height stays 601 in both (designer scale).
+        Me.Size = New Drawing.Size(393 * ScaleFactor.Width, 601 * ScaleFactor.Height)
         '設定預設值
         Me.ComboBox_MainTarget.SelectedIndex = 0
         ' Each SelectedIndex assignment here fires SelectedIndexChanged, which calls
@@ -690,11 +699,11 @@ Public Class Dialog_TargetSelect
     Private Sub Button_advance_Click(sender As Object, e As EventArgs) Handles Button_advance.Click
         If Advanced = True Then
             Me.Button_advance.Text = "進階>>"
-            Me.Size = New Drawing.Size(393, 601)
+            Me.Size = New Drawing.Size(393 * ScaleFactor.Width, 601 * ScaleFactor.Height)
             Advanced = False
         Else
             Me.Button_advance.Text = "<<縮小"
-            Me.Size = New Drawing.Size(748, 601)
+            Me.Size = New Drawing.Size(748 * ScaleFactor.Width, 601 * ScaleFactor.Height)
             Advanced = True
         End If
     End Sub
