@@ -563,7 +563,7 @@ Public Class Dialog_TargetSelect
     End Sub
 
     Private Sub VScrollBar_resultPreview_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBar_resultPreview.Scroll
-        Preview_location()
+        Me.Label_targetPreview.Location = New Drawing.Point(Me.Label_targetPreview.Location.X, 18 - e.NewValue)
     End Sub
 
     Private Sub Preview_location()
