@@ -194,6 +194,12 @@ Public Class Form_CheckUpdate
         '完成
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' Only the ping (step 0) and the version compare (step 3) can throw out of DoWork.
+        If e.Error IsNot Nothing Then
+            If user_check_update = True Then : error_num = If(progress <= 0, 1, 3)
+            End If
+            progress = 999
+        End If
         If error_num > 0 Then
             ' Form_Main receives only nonzero codes, 1 to 5 by the step that failed.
             Form_Main.update_error = error_num

@@ -70,6 +70,18 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub A_version_file_ending_in_a_blank_line_is_reported()
+        Using Stubs.UpdateServer("", Link)
+            Ui.Run(Sub()
+                       Dim main = FreshMenu()
+                       Dim messages = MsgBoxes(Sub() main.CheckUpdateToolStripMenuItem.PerformClick())
+                       Assert.Equal({"無法讀取版本檢閱檔，請稍後再試一次。"}, messages)
+                       Assert.Equal("下載最新版本 (&D)", main.DownloadUpdateToolStripMenuItem.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub The_download_item_hands_the_link_to_the_browser()
         Dim log = Stubs.Browser()
         Ui.Run(Sub()
