@@ -254,6 +254,8 @@ Public Class Form_CustomEntity
                     Output = Output & "sheep"
                 Case "馬／驢／騾"
                     Output = Output & ""
+                    xxx = MsgBox("選擇的實體可能還沒被寫入程式碼！" & Chr(13) & Chr(10) & "(目前版本只有怪物、BOSS與非生物的物件類實體可以使用)", MsgBoxStyle.Exclamation, "錯誤")
+                    commandok = 0
                 Case "烏賊"
                     Output = Output & "squid"
                 Case "蝙蝠"
@@ -335,7 +337,7 @@ Public Class Form_CustomEntity
             If tags <> 0 Then
                 OutputNBT = OutputNBT & ","
             End If
-            OutputNBT = OutputNBT & "CustomName:" & Chr(34) & TextBox_CustomName.Text & Chr(34)
+            OutputNBT = OutputNBT & "CustomName:" & Chr(34) & TextBox_CustomName.Text.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) & Chr(34)
             tags = 1
         End If
 

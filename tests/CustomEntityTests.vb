@@ -24,6 +24,9 @@ Public Class CustomEntityTests
                    Assert.Equal("/summon minecraft:zombie ~ ~5 ~ {CustomName:""Bob"",CustomNameVisible:1b,Attributes:[{Base:20d,Name:""generic.maxHealth""}],Health:20f,IsBaby:1b,CanBreakDoors:1b}", f.Text_OutPut.Text)
                    Press(f.Button_Copy)
                    Assert.Equal(f.Text_OutPut.Text, Clipboard.GetText())
+                   f.TextBox_CustomName.Text = "Bob ""the"" \o/"
+                   Press(f.Button_Output)
+                   Assert.StartsWith("/summon minecraft:zombie ~ ~5 ~ {CustomName:""Bob \""the\"" \\o/"",", f.Text_OutPut.Text)
                End Sub)
     End Sub
 
@@ -70,6 +73,9 @@ Public Class CustomEntityTests
                    Assert.Equal({"選擇的Minecraft版本還沒被寫入程式碼！" & vbCrLf & "(目前版本只能選擇1.11以上)"}, MsgBoxes(Sub() Press(f.Button_Output)))
                    f.ComboBox_Version.SelectedIndex = 0
                    f.Combo_entity_category.SelectedIndex = 5
+                   Assert.Single(MsgBoxes(Sub() Press(f.Button_Output)))
+                   f.Combo_entity_category.SelectedIndex = 1
+                   f.ListBox_entity.SelectedItem = "馬／驢／騾"
                    Assert.Single(MsgBoxes(Sub() Press(f.Button_Output)))
                    Assert.Equal(good, f.Text_OutPut.Text)
                End Sub)
