@@ -2,7 +2,7 @@ Public Class Form_UpdateDetail
 
     Private Sub 重新整理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 重新整理ToolStripMenuItem.Click
         LoadingStatusLabel1.Text = "資訊讀取中......"
-        WebBrowser1.Refresh()
+        WebBrowser1.Navigate(WebBrowser1.Url?.AbsoluteUri)
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
