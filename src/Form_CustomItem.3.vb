@@ -47,8 +47,8 @@ Partial Public Class Form_CustomItem
                 Output_NBTtags += ","
             End If
             Output_NBTtags += "Name:"""
-            ' The name text is placed between the quotes unchanged.
-            Output_NBTtags += TextBox_CustomName.Text
+            ' The name text is placed between the quotes, its backslashes and quotes escaped.
+            Output_NBTtags += TextBox_CustomName.Text.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34))
             Output_NBTtags += """"
             displayTags00 = 1
         End If

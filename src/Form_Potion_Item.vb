@@ -167,9 +167,9 @@ Public Class Form_Potion_Item
                 If tags_display <> 0 Then
                     Output_NBTtags += ","
                 End If
-                ' The name is placed between double quotes exactly as typed.
+                ' The name is placed between double quotes, its backslashes and quotes escaped.
                 Output_NBTtags += "Name:"""
-                Output_NBTtags += TextBox_itemname.Text
+                Output_NBTtags += TextBox_itemname.Text.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34))
                 Output_NBTtags += """"
                 tags_display = 1
             End If

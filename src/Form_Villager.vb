@@ -206,7 +206,7 @@ Public Class Form_Villager
             If NBTtags <> 0 Then
                 Output = Output + ","
             End If
-            Output = Output + "CustomName:" + """" + TextBox_CustomName.Text + """"
+            Output = Output + "CustomName:" + """" + TextBox_CustomName.Text.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) + """"
             NBTtags = 1
         End If
 
