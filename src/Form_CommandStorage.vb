@@ -20,8 +20,8 @@ Public Class Form_CommandStorage
         ' Style 48+4 shows an exclamation icon with Yes and No buttons, and a result of 6 means
         ' Yes. End stops the process at once, so other open windows close without their closing
         ' events.
-        xxx = MsgBox("確定要關閉整個程式？" & vbCrLf & "其他功能視窗將會被一起關閉！", 48 + 4, "系統訊息")
-        If xxx = 6 Then
+        xxx = MsgBox("確定要關閉整個程式？" & vbCrLf & "其他功能視窗將會被一起關閉！", vbExclamation + vbYesNo, "系統訊息")
+        If xxx = vbYes Then
             End
         End If
     End Sub
@@ -30,7 +30,7 @@ Public Class Form_CommandStorage
 #Region "添加指令"
     Private Sub Button_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Add.Click
         If TextBox_Command.Text = "" Then
-            xxx = MsgBox("指令不能為空！", 16, "錯誤")
+            xxx = MsgBox("指令不能為空！", vbCritical, "錯誤")
         Else
             ' Only exactly empty text is refused. Whitespace and duplicates are added.
             ListBox_List.Items.Add(TextBox_Command.Text)
@@ -44,7 +44,7 @@ Public Class Form_CommandStorage
         ' With nothing selected, SelectedItem is Nothing, which VB compares equal to "", so this
         ' also catches no selection. Empty text never reaches the list.
         If ListBox_List.SelectedItem = "" Then
-            xxx = MsgBox("沒有選擇指令！", 16, "錯誤")
+            xxx = MsgBox("沒有選擇指令！", vbCritical, "錯誤")
         Else
             My.Computer.Clipboard.SetText(ListBox_List.SelectedItem)
             BottomMessage.Text = "項目複製成功！"
@@ -58,9 +58,9 @@ Public Class Form_CommandStorage
     End Sub
 
     Private Sub Button_DelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DelAll.Click
-        xxx = MsgBox("確定清空指令暫存清單？", 48 + 4, "系統訊息")
+        xxx = MsgBox("確定清空指令暫存清單？", vbExclamation + vbYesNo, "系統訊息")
         ' Same Yes/No dialog as quitting, and 6 is Yes.
-        If xxx = 6 Then
+        If xxx = vbYes Then
             ListBox_List.Items.Clear()
         End If
     End Sub
@@ -71,7 +71,7 @@ Public Class Form_CommandStorage
 
     Private Sub 複製選擇的指令CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 複製選擇的指令CToolStripMenuItem.Click
         If ListBox_List.SelectedItem = "" Then
-            xxx = MsgBox("沒有選擇指令！", 16, "錯誤")
+            xxx = MsgBox("沒有選擇指令！", vbCritical, "錯誤")
         Else
             My.Computer.Clipboard.SetText(ListBox_List.SelectedItem)
             BottomMessage.Text = "項目複製成功！"
@@ -89,7 +89,7 @@ Public Class Form_CommandStorage
     Private Sub TextBox_Command_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_Command.KeyDown
         If e.KeyCode = Keys.Enter Then
             If TextBox_Command.Text = "" Then
-                xxx = MsgBox("指令不能為空！", 16, "錯誤")
+                xxx = MsgBox("指令不能為空！", vbCritical, "錯誤")
             Else
                 ListBox_List.Items.Add(TextBox_Command.Text)
                 TextBox_Command.Text = ""

@@ -26,7 +26,7 @@ Partial Public Class Form_CustomItem
         xxx = MsgBox("確定要關閉整個程式？" & vbCrLf & "其他功能視窗將會被一起關閉！", vbYesNo + vbCritical + vbQuestion, "系統訊息")
         ' MsgBox returns 6 for Yes. End stops the process at once, so no other open window gets
         ' its closing events.
-        If xxx = 6 Then
+        If xxx = vbYes Then
             End
         End If
     End Sub
@@ -59,7 +59,7 @@ Partial Public Class Form_CustomItem
 
     Private Sub Button_Reset_Click(sender As System.Object, e As System.EventArgs) Handles Button_Reset.Click
         xxx = MsgBox("確定要將所有欄位清空恢復預設狀態？", vbYesNo + vbCritical + vbQuestion, "系統訊息")
-        If xxx = 6 Then
+        If xxx = vbYes Then
             TextBox_Item_MainID.Text = ""
 
             ' The sub ID is reset to "0" rather than cleared because it is written straight into
@@ -147,7 +147,7 @@ Partial Public Class Form_CustomItem
 
     Private Sub Button_ClearEnch_Click(sender As System.Object, e As System.EventArgs) Handles Button_ClearEnch.Click
         xxx = MsgBox("確定要將所有附魔等級歸零？", vbYesNo + vbCritical + vbQuestion, "系統訊息")
-        If xxx = 6 Then
+        If xxx = vbYes Then
             ClearEnchant()
         End If
     End Sub
