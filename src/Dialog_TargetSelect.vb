@@ -563,7 +563,9 @@ Public Class Dialog_TargetSelect
     End Sub
 
     Private Sub VScrollBar_resultPreview_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBar_resultPreview.Scroll
-        Me.Label_targetPreview.Location = New Drawing.Point(Me.Label_targetPreview.Location.X, 18 - e.NewValue)
+        ' The bar takes its new value only after this event, so it is set here first.
+        Me.VScrollBar_resultPreview.Value = e.NewValue
+        Preview_location()
     End Sub
 
     Private Sub Preview_location()

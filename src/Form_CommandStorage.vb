@@ -17,8 +17,7 @@ Public Class Form_CommandStorage
     End Sub
 
     Private Sub 結束整個程式ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 結束整個程式ToolStripMenuItem.Click
-        ' Style 48+4 shows an exclamation icon with Yes and No buttons, and a result of 6 means
-        ' Yes. End stops the process at once, so other open windows close without their closing
+        ' End stops the process at once, so other open windows close without their closing
         ' events.
         xxx = MsgBox("確定要關閉整個程式？" & vbCrLf & "其他功能視窗將會被一起關閉！", vbExclamation + vbYesNo, "系統訊息")
         If xxx = vbYes Then
@@ -59,7 +58,7 @@ Public Class Form_CommandStorage
 
     Private Sub Button_DelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DelAll.Click
         xxx = MsgBox("確定清空指令暫存清單？", vbExclamation + vbYesNo, "系統訊息")
-        ' Same Yes/No dialog as quitting, and 6 is Yes.
+        ' Same Yes/No dialog as quitting.
         If xxx = vbYes Then
             ListBox_List.Items.Clear()
         End If

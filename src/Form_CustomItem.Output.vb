@@ -24,8 +24,7 @@ Partial Public Class Form_CustomItem
 
     Private Sub 結束整個程式ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 結束整個程式ToolStripMenuItem.Click
         xxx = MsgBox("確定要關閉整個程式？" & vbCrLf & "其他功能視窗將會被一起關閉！", vbYesNo + vbCritical + vbQuestion, "系統訊息")
-        ' MsgBox returns 6 for Yes. End stops the process at once, so no other open window gets
-        ' its closing events.
+        ' End stops the process at once, so no other open window gets its closing events.
         If xxx = vbYes Then
             End
         End If
