@@ -544,8 +544,9 @@ Public Class Form_CustomEntity
 
     Private Sub ListBox_entity_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_entity.SelectedIndexChanged
         ' The tab indexes follow the order the pages are added in the designer: 0 none, 1 zombie,
-        ' 2 zombie villager, 3 husk, 4 creeper.
-        Select Case ListBox_entity.SelectedItem.ToString()
+        ' 2 zombie villager, 3 husk, 4 creeper. With no entity selected, as while a category
+        ' switch clears the list, Case Else shows page 0.
+        Select Case ListBox_entity.SelectedItem?.ToString()
             Case "殭屍"
                 TabControl_specific_tag.SelectedIndex = 1
             Case "村民殭屍"

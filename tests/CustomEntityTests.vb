@@ -75,6 +75,8 @@ Public Class CustomEntityTests
                    f.Combo_entity_category.SelectedIndex = 5
                    Assert.Single(MsgBoxes(Sub() Press(f.Button_Output)))
                    f.Combo_entity_category.SelectedIndex = 1
+                   ' Clearing the list on a category switch leaves no entity selected for a moment.
+                   f.ListBox_entity.SelectedIndex = -1
                    f.ListBox_entity.SelectedItem = "馬／驢／騾"
                    Assert.Single(MsgBoxes(Sub() Press(f.Button_Output)))
                    Assert.Equal(good, f.Text_OutPut.Text)
